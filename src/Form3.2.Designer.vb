@@ -67,4 +67,61 @@ Partial Class Form3
     Friend WithEvents btnColor3 As System.Windows.Forms.Button
     Friend WithEvents btnColor2 As System.Windows.Forms.Button
     Friend WithEvents btnColor1 As System.Windows.Forms.Button
+    Friend WithEvents lbl1 As System.Windows.Forms.Label
+    Friend WithEvents lbl2 As System.Windows.Forms.Label
+    Friend WithEvents lbl3 As System.Windows.Forms.Label
+    Friend WithEvents lbl4 As System.Windows.Forms.Label
+    Friend WithEvents lbl5 As System.Windows.Forms.Label
+    Friend WithEvents lbl6 As System.Windows.Forms.Label
+    Friend WithEvents lbl7 As System.Windows.Forms.Label
+    Friend WithEvents lbl8 As System.Windows.Forms.Label
+    Friend WithEvents lbl9 As System.Windows.Forms.Label
+    Friend WithEvents lbl10 As System.Windows.Forms.Label
+    Friend WithEvents lbl11 As System.Windows.Forms.Label
+    Friend WithEvents lbl12 As System.Windows.Forms.Label
+    Friend WithEvents lbl13 As System.Windows.Forms.Label
+    Friend WithEvents lbl14 As System.Windows.Forms.Label
+    Friend WithEvents lbl15 As System.Windows.Forms.Label
+    Friend WithEvents lbl16 As System.Windows.Forms.Label
+    Friend WithEvents lbl17 As System.Windows.Forms.Label
+    Friend WithEvents lbl18 As System.Windows.Forms.Label
+    Friend WithEvents lbl19 As System.Windows.Forms.Label
+    Friend WithEvents lbl20 As System.Windows.Forms.Label
+    Friend WithEvents lbl21 As System.Windows.Forms.Label
+    Friend WithEvents lbl22 As System.Windows.Forms.Label
+    Friend WithEvents lbl23 As System.Windows.Forms.Label
+    Friend WithEvents lbl24 As System.Windows.Forms.Label
+    Friend WithEvents lbl25 As System.Windows.Forms.Label
+    Friend WithEvents lbl26 As System.Windows.Forms.Label
+    Friend WithEvents lbl27 As System.Windows.Forms.Label
+    Friend WithEvents lbl28 As System.Windows.Forms.Label
+    Friend WithEvents lbl29 As System.Windows.Forms.Label
+    Friend WithEvents lbl30 As System.Windows.Forms.Label
+    Friend WithEvents lbl31 As System.Windows.Forms.Label
+    Friend WithEvents lbl32 As System.Windows.Forms.Label
+    Friend WithEvents lbl33 As System.Windows.Forms.Label
+    Friend WithEvents lbl34 As System.Windows.Forms.Label
+    Friend WithEvents lbl35 As System.Windows.Forms.Label
+    Friend WithEvents lbl36 As System.Windows.Forms.Label
+    Friend WithEvents lbl37 As System.Windows.Forms.Label
+    Friend WithEvents picTitle As System.Windows.Forms.PictureBox
+    Friend WithEvents picBack As System.Windows.Forms.PictureBox
+    Friend WithEvents btnNew As System.Windows.Forms.Button
+    Friend WithEvents btnHelp As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+
+    'Windows フォーム デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
 End Class

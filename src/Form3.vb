@@ -194,7 +194,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub Form3_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error GoTo lblError
         ' The count includes this process, so more than one means another copy with the same name
         ' is running.
@@ -203,6 +203,9 @@ Partial Public Class Form3
             ' Close does not leave this handler, so the lines below still run.
             Me.Close()
         End If
+        subLogin()
+        ' Under Mono a Close in Load disposes the form at once, so a closed form stops here.
+        If Me.IsDisposed Then Exit Sub
         subSetUpForm()
         subDaySelect()
         ' The layout is designed for 1280x800, which is a 1.6 width-to-height ratio.
@@ -295,7 +298,7 @@ lblError:
     End Sub
 
 
-    Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
         ' Uses the default Form4 instance and hides this form rather than closing it.
         Form4.Show()
         Me.Hide()
@@ -648,5 +651,104 @@ lblError:
         subDaySelect()
     End Sub
 
+    Public Sub New()
+        InitializeComponent()
+        ' Each day cell, and the note label inside it, chooses its day.
+        For intCell = 1 To 37
+            AddHandler Me.Controls("GroupBox" & intCell).MouseDown, AddressOf Day_MouseDown
+            AddHandler Me.Controls("GroupBox" & intCell).Controls("lbl" & intCell).MouseDown, AddressOf Day_MouseDown
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Draws gdatDate's month: GroupBox1..37 run from the Sunday of the first week, each with its
+    ''' day number and, in lbl1..37, that day's note on its colour; cells outside the month are
+    ''' hidden. cboDisplay lists the year before and after the month.
+    ''' </summary>
+    Private Sub subSetUpForm()
+        Dim cn As New System.Data.SqlServerCe.SqlCeConnection
+        Dim cmd As System.Data.SqlServerCe.SqlCeCommand
+        Dim daGet As New System.Data.DataTable
+        Dim da As System.Data.SqlServerCe.SqlCeDataAdapter
+        Dim datFirst As Date = DateSerial(gdatDate.Year, gdatDate.Month, 1)
+        Dim intOffset As Integer = Weekday(datFirst) - 1
+        cn.ConnectionString = gstrConn
+        cmd = cn.CreateCommand
+        da = New System.Data.SqlServerCe.SqlCeDataAdapter(cmd)
+        cmd.CommandText = "SELECT 日付, テキスト, 背景色 FROM スケジュール WHERE 日付 >= @first AND 日付 < @next"
+        cmd.Parameters.AddWithValue("@first", datFirst)
+        cmd.Parameters.AddWithValue("@next", datFirst.AddMonths(1))
+        da.Fill(daGet)
+        cmd.Dispose()
+        cn.Dispose()
+
+        For intCell = 1 To 37
+            Dim datDay As Date = datFirst.AddDays(intCell - 1 - intOffset)
+            Me.Controls("GroupBox" & intCell).Visible = (datDay.Month = datFirst.Month)
+            Me.Controls("GroupBox" & intCell).Text = datDay.Day
+            Me.Controls("GroupBox" & intCell).Controls("lbl" & intCell).Text = ""
+            Me.Controls("GroupBox" & intCell).Controls("lbl" & intCell).BackColor = Color.White
+        Next
+        For Each row As DataRow In daGet.Rows
+            With Me.Controls("GroupBox" & (row("日付").Day + intOffset)).Controls("lbl" & (row("日付").Day + intOffset))
+                .Text = row("テキスト").ToString
+                .BackColor = Color.FromArgb(row("背景色"))
+            End With
+        Next
+
+        cboDisplay.Items.Clear()
+        For intMonth = -12 To 12
+            cboDisplay.Items.Add(Format(datFirst.AddMonths(intMonth), "yyyy年M月"))
+        Next
+        cboDisplay.SelectedIndex = 12
+    End Sub
+
+    ''' <summary>
+    ''' Shows gdatDate in grbToday with the note and colour its cell holds, and loads them into the
+    ''' editor.
+    ''' </summary>
+    Private Sub subDaySelect()
+        Dim intCell As Integer = gdatDate.Day + Weekday(DateSerial(gdatDate.Year, gdatDate.Month, 1)) - 1
+        Dim lbl As Control = Me.Controls("GroupBox" & intCell).Controls("lbl" & intCell)
+        grbToday.Text = gdatDate.Day
+        lblToday.Text = lbl.Text
+        lblToday.BackColor = lbl.BackColor
+        txtToday.Text = lbl.Text
+        txtToday.BackColor = lbl.BackColor
+    End Sub
+
+    ''' <summary>
+    ''' A click on a day cell chooses that day; the right button also opens MenuYotei.
+    ''' </summary>
+    Private Sub Day_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Dim intCell As Integer = CInt(sender.Name.Replace("GroupBox", "").Replace("lbl", ""))
+        Dim datFirst As Date = DateSerial(gdatDate.Year, gdatDate.Month, 1)
+        gdatDate = datFirst.AddDays(intCell - Weekday(datFirst))
+        subDaySelect()
+        If e.Button = MouseButtons.Right Then
+            MenuYotei.Show(sender, e.Location)
+        End If
+    End Sub
+
+    Private Sub btnLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeft.Click
+        gdatDate = gdatDate.AddMonths(-1)
+        subSetUpForm()
+        subDaySelect()
+    End Sub
+
+    Private Sub btnRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRight.Click
+        gdatDate = gdatDate.AddMonths(1)
+        subSetUpForm()
+        subDaySelect()
+    End Sub
+
+    ''' <summary>
+    ''' Item 12 is the month shown, so the chosen item is that many months away.
+    ''' </summary>
+    Private Sub cboDisplay_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboDisplay.SelectionChangeCommitted
+        gdatDate = gdatDate.AddMonths(cboDisplay.SelectedIndex - 12)
+        subSetUpForm()
+        subDaySelect()
+    End Sub
 
 End Class
