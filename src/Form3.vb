@@ -78,7 +78,7 @@ Partial Public Class Form3
     ''' Shift+Enter saves the note and colour for the chosen day; Escape closes the editor without
     ''' writing anything.
     ''' </summary>
-    Private Sub txtToday_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtToday_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtToday.KeyDown
         Dim cn As New System.Data.SqlServerCe.SqlCeConnection
         Dim msg As String
         Dim cmd As System.Data.SqlServerCe.SqlCeCommand
@@ -190,7 +190,7 @@ Partial Public Class Form3
         txtToday.BackColor = btn.BackColor
     End Sub
 
-    Private Sub txtToday_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtToday_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtToday.Click
 
     End Sub
 
@@ -308,7 +308,7 @@ lblError:
     ''' Deletes all data, resets the budget, bank names and chart items, then seeds holidays. Each
     ''' statement runs on its own, so an error midway leaves the earlier statements applied.
     ''' </summary>
-    Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
         Dim cn As New System.Data.SqlServerCe.SqlCeConnection
         Dim Month As Integer
         Dim msg As String
@@ -728,6 +728,20 @@ lblError:
         If e.Button = MouseButtons.Right Then
             MenuYotei.Show(sender, e.Location)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Opens the editor on the chosen day's note and colour; txtToday_KeyDown saves or cancels it.
+    ''' </summary>
+    Private Sub MenuInput_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuInput.Click
+        lblToday.Visible = False
+        txtToday.Visible = True
+        pnlColor.Visible = True
+        txtToday.Focus()
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Me.Close()
     End Sub
 
     Private Sub btnLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeft.Click

@@ -79,6 +79,12 @@ Public MustInherit Class ProgramTest
             Invoke(control, {New MouseEventArgs(button, 1, 5, 5, 0)})
     End Sub
 
+    ''' <summary>Raises a key press on a control.</summary>
+    Protected Shared Sub Key(control As Control, keys As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).
+            Invoke(control, {New KeyEventArgs(keys)})
+    End Sub
+
     ''' <summary>Chooses an item of a combo box as a user does.</summary>
     Protected Shared Sub Choose(combo As ComboBox, index As Integer)
         combo.SelectedIndex = index
