@@ -666,21 +666,10 @@ lblError:
     ''' hidden. cboDisplay lists the year before and after the month.
     ''' </summary>
     Private Sub subSetUpForm()
-        Dim cn As New System.Data.SqlServerCe.SqlCeConnection
-        Dim cmd As System.Data.SqlServerCe.SqlCeCommand
-        Dim daGet As New System.Data.DataTable
-        Dim da As System.Data.SqlServerCe.SqlCeDataAdapter
         Dim datFirst As Date = DateSerial(gdatDate.Year, gdatDate.Month, 1)
         Dim intOffset As Integer = Weekday(datFirst) - 1
-        cn.ConnectionString = gstrConn
-        cmd = cn.CreateCommand
-        da = New System.Data.SqlServerCe.SqlCeDataAdapter(cmd)
-        cmd.CommandText = "SELECT 日付, テキスト, 背景色 FROM スケジュール WHERE 日付 >= @first AND 日付 < @next"
-        cmd.Parameters.AddWithValue("@first", datFirst)
-        cmd.Parameters.AddWithValue("@next", datFirst.AddMonths(1))
-        da.Fill(daGet)
-        cmd.Dispose()
-        cn.Dispose()
+        Dim daGet As DataTable = fncQuery("SELECT 日付, テキスト, 背景色 FROM スケジュール WHERE 日付 >= @first AND 日付 < @next",
+                                          "@first", datFirst, "@next", datFirst.AddMonths(1))
 
         For intCell = 1 To 37
             Dim datDay As Date = datFirst.AddDays(intCell - 1 - intOffset)
@@ -742,6 +731,11 @@ lblError:
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
+    End Sub
+
+    Private Sub cmdForm2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdForm2.Click
+        Form2.Show()
+        Me.Hide()
     End Sub
 
     Private Sub btnLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeft.Click

@@ -1,0 +1,162 @@
+''' <summary>
+''' 現金入力: the chosen day's spending, read and saved through 支出金額TableAdapter, and the day's
+''' 引出, 預入 and 残高, one 残高 row a day. 登録 saves them; 閉じる returns to the calendar.
+''' </summary>
+Public Class Form2
+
+    Private mtaShishutsu As New 家計簿compactDBDataSetTableAdapters.支出金額TableAdapter
+    Private mdtShishutsu As 家計簿compactDBDataSet.支出金額DataTable
+    Private mdtNames As DataTable
+    Private mblnZandaka As Boolean
+    Private mcurZenjitsu As Decimal
+
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        mdtNames = fncMeisaiNames()
+        For Each row As DataRow In mdtNames.Rows
+            If Not colName.Items.Contains(row("支出名")) Then colName.Items.Add(row("支出名"))
+        Next
+        dtpDate.Value = gdatDate
+        subSetUpForm()
+        ' Joined here, so that setting the date above does not load the day twice.
+        AddHandler dtpDate.ValueChanged, AddressOf dtpDate_ValueChanged
+        subChangeDispZoom(Me)
+    End Sub
+
+    ''' <summary>
+    ''' Loads the day: its 支出金額 rows in the order of their no, and its 残高 row. For a day
+    ''' without one, 残高 is proposed from the latest earlier balance.
+    ''' </summary>
+    Private Sub subSetUpForm()
+        Dim dtZandaka As DataTable
+        mdtShishutsu = mtaShishutsu.GetData()
+        dgvShishutsu.Rows.Clear()
+        For Each row As DataRow In fncDayRows()
+            Dim intRow As Integer = dgvShishutsu.Rows.Add()
+            Dim rowName As DataRow = fncMeisaiRow(mdtNames, row("支出コード"), row("支出明細コード"))
+            dgvShishutsu.Item(0, intRow).Value = rowName("支出名")
+            subSetMeisaiList(dgvShishutsu, mdtNames, intRow)
+            dgvShishutsu.Item(1, intRow).Value = rowName("支出明細名")
+            dgvShishutsu.Item(2, intRow).Value = row("支出金額")
+            dgvShishutsu.Item(3, intRow).Value = row("メモ")
+            dgvShishutsu.Rows(intRow).Tag = row
+        Next
+
+        dtZandaka = fncQuery("SELECT 残高 FROM 残高 WHERE 日付 < @day AND 残高 IS NOT NULL ORDER BY 日付 DESC", "@day", dtpDate.Value.Date)
+        mcurZenjitsu = If(dtZandaka.Rows.Count > 0, dtZandaka.Rows(0)(0), 0)
+        dtZandaka = fncQuery("SELECT 残高, 引出, 預入 FROM 残高 WHERE 日付 = @day", "@day", dtpDate.Value.Date)
+        mblnZandaka = dtZandaka.Rows.Count > 0
+        txtHikidashi.Text = ""
+        txtAzukeire.Text = ""
+        If mblnZandaka Then
+            txtZandaka.Text = dtZandaka.Rows(0)(0).ToString
+            txtHikidashi.Text = dtZandaka.Rows(0)(1).ToString
+            txtAzukeire.Text = dtZandaka.Rows(0)(2).ToString
+        End If
+        subProposeZandaka()
+    End Sub
+
+    Private Function fncDayRows() As DataRow()
+        Return mdtShishutsu.Select("日付 = #" & dtpDate.Value.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#", "no")
+    End Function
+
+    ''' <summary>
+    ''' For a day without its 残高 row: the latest earlier 残高 + 引出 - 預入 - the spending of codes
+    ''' 1 to 11 + the income of code 12.
+    ''' </summary>
+    Private Sub subProposeZandaka()
+        If mblnZandaka Then Exit Sub
+        Dim curZandaka As Decimal = mcurZenjitsu + fncAmount(txtHikidashi.Text) - fncAmount(txtAzukeire.Text)
+        For Each gridRow As DataGridViewRow In dgvShishutsu.Rows
+            If gridRow.Cells(0).Value Is Nothing Then Continue For
+            If mdtNames.Select("支出名 = '" & gridRow.Cells(0).Value & "'")(0)("支出コード") = 12 Then
+                curZandaka += fncAmount(gridRow.Cells(2).Value)
+            Else
+                curZandaka -= fncAmount(gridRow.Cells(2).Value)
+            End If
+        Next
+        txtZandaka.Text = curZandaka
+    End Sub
+
+    Private Shared Function fncAmount(ByVal value As Object) As Decimal
+        Return If(IsNumeric(value), CDec(value), 0)
+    End Function
+
+    Private Sub dtpDate_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        subSetUpForm()
+    End Sub
+
+    Private Sub dgvShishutsu_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles dgvShishutsu.CellBeginEdit
+        If e.ColumnIndex = 1 Then subSetMeisaiList(dgvShishutsu, mdtNames, e.RowIndex)
+    End Sub
+
+    Private Sub dgvShishutsu_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvShishutsu.CellValueChanged
+        subProposeZandaka()
+    End Sub
+
+    Private Sub txtHikidashi_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtHikidashi.TextChanged, txtAzukeire.TextChanged
+        subProposeZandaka()
+    End Sub
+
+    ''' <summary>
+    ''' Saves the day's rows, given a 支出名, a 支出明細名 and a numeric amount each, and its 残高 row.
+    ''' A row taken out of the grid is deleted; a new one takes the day's next no.
+    ''' </summary>
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Dim intNo As Integer = 0
+        For Each gridRow As DataGridViewRow In dgvShishutsu.Rows
+            If gridRow.IsNewRow Then Continue For
+            If fncMeisaiRow(mdtNames, gridRow.Cells(0).Value, gridRow.Cells(1).Value) Is Nothing Then
+                MsgBox("支出名と支出明細名を選んでください", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
+            If Not IsNumeric(gridRow.Cells(2).Value) Then
+                MsgBox("金額は数字で入力してください", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
+        Next
+        For Each txt As TextBox In {txtHikidashi, txtAzukeire, txtZandaka}
+            If txt.Text <> "" And Not IsNumeric(txt.Text) Then
+                MsgBox("金額は数字で入力してください", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
+        Next
+
+        For Each row As DataRow In fncDayRows()
+            intNo = Math.Max(intNo, row("no"))
+            If Not dgvShishutsu.Rows.Cast(Of DataGridViewRow).Any(Function(gridRow) gridRow.Tag Is row) Then row.Delete()
+        Next
+        For Each gridRow As DataGridViewRow In dgvShishutsu.Rows
+            If gridRow.IsNewRow Then Continue For
+            Dim row As DataRow = gridRow.Tag
+            If row Is Nothing Then
+                intNo += 1
+                row = mdtShishutsu.NewRow()
+                row("日付") = dtpDate.Value.Date
+                row("no") = intNo
+                mdtShishutsu.Rows.Add(row)
+            End If
+            Dim rowName As DataRow = fncMeisaiRow(mdtNames, gridRow.Cells(0).Value, gridRow.Cells(1).Value)
+            row("支出コード") = rowName("支出コード")
+            row("支出明細コード") = rowName("支出明細コード")
+            row("支出金額") = CDec(gridRow.Cells(2).Value)
+            row("メモ") = If(gridRow.Cells(3).Value, DBNull.Value)
+        Next
+        mtaShishutsu.Update(mdtShishutsu)
+
+        fncQuery(If(mblnZandaka,
+                    "UPDATE 残高 SET 残高 = @zandaka, 引出 = @hikidashi, 預入 = @azukeire WHERE 日付 = @day",
+                    "INSERT INTO 残高 (日付, 残高, 引出, 預入) VALUES (@day, @zandaka, @hikidashi, @azukeire)"),
+                 "@day", dtpDate.Value.Date, "@zandaka", fncValue(txtZandaka.Text),
+                 "@hikidashi", fncValue(txtHikidashi.Text), "@azukeire", fncValue(txtAzukeire.Text))
+        subSetUpForm()
+    End Sub
+
+    Private Shared Function fncValue(ByVal strText As String) As Object
+        Return If(strText = "", DBNull.Value, CObj(CDec(strText)))
+    End Function
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Form3.Show()
+        Me.Close()
+    End Sub
+End Class
