@@ -12,9 +12,7 @@ Public Class Form2
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         mdtNames = fncMeisaiNames()
-        For Each row As DataRow In mdtNames.Rows
-            If Not colName.Items.Contains(row("支出名")) Then colName.Items.Add(row("支出名"))
-        Next
+        subSetNameList(colName, mdtNames)
         dtpDate.Value = gdatDate
         subSetUpForm()
         ' Joined here, so that setting the date above does not load the day twice.
@@ -31,14 +29,7 @@ Public Class Form2
         mdtShishutsu = mtaShishutsu.GetData()
         dgvShishutsu.Rows.Clear()
         For Each row As DataRow In fncDayRows()
-            Dim intRow As Integer = dgvShishutsu.Rows.Add()
-            Dim rowName As DataRow = fncMeisaiRow(mdtNames, row("支出コード"), row("支出明細コード"))
-            dgvShishutsu.Item(0, intRow).Value = rowName("支出名")
-            subSetMeisaiList(dgvShishutsu, mdtNames, intRow)
-            dgvShishutsu.Item(1, intRow).Value = rowName("支出明細名")
-            dgvShishutsu.Item(2, intRow).Value = row("支出金額")
-            dgvShishutsu.Item(3, intRow).Value = row("メモ")
-            dgvShishutsu.Rows(intRow).Tag = row
+            subAddGridRow(dgvShishutsu, mdtNames, row, row("支出金額"), row("メモ"))
         Next
 
         dtZandaka = fncQuery("SELECT 残高 FROM 残高 WHERE 日付 < @day AND 残高 IS NOT NULL ORDER BY 日付 DESC", "@day", dtpDate.Value.Date)
@@ -102,45 +93,21 @@ Public Class Form2
     ''' A row taken out of the grid is deleted; a new one takes the day's next no.
     ''' </summary>
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        Dim intNo As Integer = 0
-        For Each gridRow As DataGridViewRow In dgvShishutsu.Rows
-            If gridRow.IsNewRow Then Continue For
-            If fncMeisaiRow(mdtNames, gridRow.Cells(0).Value, gridRow.Cells(1).Value) Is Nothing Then
-                MsgBox("支出名と支出明細名を選んでください", MsgBoxStyle.Exclamation)
-                Exit Sub
-            End If
-            If Not IsNumeric(gridRow.Cells(2).Value) Then
-                MsgBox("金額は数字で入力してください", MsgBoxStyle.Exclamation)
-                Exit Sub
-            End If
-        Next
+        Dim strFault As String = fncGridFault(dgvShishutsu, mdtNames, 2)
         For Each txt As TextBox In {txtHikidashi, txtAzukeire, txtZandaka}
-            If txt.Text <> "" And Not IsNumeric(txt.Text) Then
-                MsgBox("金額は数字で入力してください", MsgBoxStyle.Exclamation)
-                Exit Sub
-            End If
+            If txt.Text <> "" And Not IsNumeric(txt.Text) Then strFault = "金額は数字で入力してください"
         Next
+        If strFault <> "" Then
+            MsgBox(strFault, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
 
-        For Each row As DataRow In fncDayRows()
-            intNo = Math.Max(intNo, row("no"))
-            If Not dgvShishutsu.Rows.Cast(Of DataGridViewRow).Any(Function(gridRow) gridRow.Tag Is row) Then row.Delete()
-        Next
-        For Each gridRow As DataGridViewRow In dgvShishutsu.Rows
-            If gridRow.IsNewRow Then Continue For
-            Dim row As DataRow = gridRow.Tag
-            If row Is Nothing Then
-                intNo += 1
-                row = mdtShishutsu.NewRow()
-                row("日付") = dtpDate.Value.Date
-                row("no") = intNo
-                mdtShishutsu.Rows.Add(row)
-            End If
-            Dim rowName As DataRow = fncMeisaiRow(mdtNames, gridRow.Cells(0).Value, gridRow.Cells(1).Value)
-            row("支出コード") = rowName("支出コード")
-            row("支出明細コード") = rowName("支出明細コード")
-            row("支出金額") = CDec(gridRow.Cells(2).Value)
-            row("メモ") = If(gridRow.Cells(3).Value, DBNull.Value)
-        Next
+        subSaveGrid(dgvShishutsu, mdtNames, fncDayRows(),
+            Function(intNo) mdtShishutsu.Rows.Add(Nothing, Nothing, dtpDate.Value.Date, Nothing, intNo),
+            Sub(row, gridRow)
+                row("支出金額") = CDec(gridRow.Cells(2).Value)
+                row("メモ") = If(gridRow.Cells(3).Value, DBNull.Value)
+            End Sub)
         mtaShishutsu.Update(mdtShishutsu)
 
         fncQuery(If(mblnZandaka,
@@ -150,10 +117,6 @@ Public Class Form2
                  "@hikidashi", fncValue(txtHikidashi.Text), "@azukeire", fncValue(txtAzukeire.Text))
         subSetUpForm()
     End Sub
-
-    Private Shared Function fncValue(ByVal strText As String) As Object
-        Return If(strText = "", DBNull.Value, CObj(CDec(strText)))
-    End Function
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Form3.Show()

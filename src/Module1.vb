@@ -58,6 +58,73 @@ Module Module1
         Next
     End Sub
 
+    ''' <summary>Column 0 of an input grid lists each 支出名 once.</summary>
+    Public Sub subSetNameList(ByVal col As DataGridViewComboBoxColumn, ByVal dtNames As DataTable)
+        For Each row As DataRow In dtNames.Rows
+            If Not col.Items.Contains(row("支出名")) Then col.Items.Add(row("支出名"))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Shows a saved row in an input grid: its 支出名 and 支出明細名, then the given values. The
+    ''' grid row keeps the saved row in its Tag.
+    ''' </summary>
+    Public Sub subAddGridRow(ByVal dgv As DataGridView, ByVal dtNames As DataTable, ByVal row As DataRow, ByVal ParamArray values() As Object)
+        Dim intRow As Integer = dgv.Rows.Add()
+        Dim rowName As DataRow = fncMeisaiRow(dtNames, CInt(row("支出コード")), CInt(row("支出明細コード")))
+        dgv.Item(0, intRow).Value = rowName("支出名")
+        subSetMeisaiList(dgv, dtNames, intRow)
+        dgv.Item(1, intRow).Value = rowName("支出明細名")
+        For intCol = 0 To values.Length - 1
+            dgv.Item(intCol + 2, intRow).Value = values(intCol)
+        Next
+        dgv.Rows(intRow).Tag = row
+    End Sub
+
+    ''' <summary>
+    ''' The first fault in an input grid, "" where there is none: each row needs a 支出名 and a
+    ''' 支出明細名 that pair, and a number in column intAmount.
+    ''' </summary>
+    Public Function fncGridFault(ByVal dgv As DataGridView, ByVal dtNames As DataTable, ByVal intAmount As Integer) As String
+        For Each gridRow As DataGridViewRow In dgv.Rows
+            If gridRow.IsNewRow Then Continue For
+            If fncMeisaiRow(dtNames, gridRow.Cells(0).Value, gridRow.Cells(1).Value) Is Nothing Then Return "支出名と支出明細名を選んでください"
+            If Not IsNumeric(gridRow.Cells(intAmount).Value) Then Return "金額は数字で入力してください"
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Takes an input grid into the saved rows it was filled from: a saved row no longer in the
+    ''' grid is deleted, a new grid row gets a row from fncNewRow with the next no after theirs, and
+    ''' each gets the codes of its names before subSetValues copies the rest.
+    ''' </summary>
+    Public Sub subSaveGrid(ByVal dgv As DataGridView, ByVal dtNames As DataTable, ByVal rows() As DataRow,
+                           ByVal fncNewRow As Func(Of Integer, DataRow), ByVal subSetValues As Action(Of DataRow, DataGridViewRow))
+        Dim intNo As Integer = 0
+        For Each row As DataRow In rows
+            intNo = Math.Max(intNo, row("no"))
+            If Not dgv.Rows.Cast(Of DataGridViewRow).Any(Function(gridRow) gridRow.Tag Is row) Then row.Delete()
+        Next
+        For Each gridRow As DataGridViewRow In dgv.Rows
+            If gridRow.IsNewRow Then Continue For
+            Dim row As DataRow = gridRow.Tag
+            If row Is Nothing Then
+                intNo += 1
+                row = fncNewRow(intNo)
+            End If
+            Dim rowName As DataRow = fncMeisaiRow(dtNames, gridRow.Cells(0).Value, gridRow.Cells(1).Value)
+            row("支出コード") = rowName("支出コード")
+            row("支出明細コード") = rowName("支出明細コード")
+            subSetValues(row, gridRow)
+        Next
+    End Sub
+
+    ''' <summary>An amount box's value for the database: DBNull when it is empty.</summary>
+    Public Function fncValue(ByVal strText As String) As Object
+        Return If(strText = "", DBNull.Value, CObj(CDec(strText)))
+    End Function
+
     ''' <summary>
     ''' Fits a form laid out for 1280x800 to the screen: each control's place, size and font are
     ''' scaled by gZoomX and gZoomY, and the form's own controls move down by gTop.
