@@ -442,7 +442,6 @@ Partial Class Form1
         Me.btnLoad.Text = "バックアップデータ読み込み"
         Me.btnLoad.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnLoad.UseVisualStyleBackColor = False
-        Me.btnLoad.Visible = False
         '
         'btnSave
         '
@@ -457,7 +456,6 @@ Partial Class Form1
         Me.btnSave.Text = "バックアップデータの作成"
         Me.btnSave.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.btnSave.UseVisualStyleBackColor = False
-        Me.btnSave.Visible = False
         '
         'btnMokuji6
         '

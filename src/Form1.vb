@@ -227,11 +227,11 @@ Partial Public Class Form1
                                 temp = 0
                             End If
                             intRowTotal(intrec) += temp
-                            ' Row index 12 is subtracted from the day and week totals, while every
-                            ' other spending row is added. This, and the fixed rows 11 and 12
-                            ' coloured above, assume the 支出名 order puts those items at those
-                            ' positions.
-                            If intrec <> 12 Then
+                            ' Row index 11, the income of 支出コード 12, is subtracted from the day
+                            ' and week totals, while every other spending row is added. This, and
+                            ' the fixed rows 11 and 12 coloured above, assume the 支出名 order puts
+                            ' those items at those positions.
+                            If intrec <> 11 Then
                                 intRuikei(intday) += temp
                                 ruikei += temp
                             Else
@@ -640,5 +640,376 @@ Partial Public Class Form1
         cmd.Dispose()
         con.Dispose()
 
+    End Sub
+
+    '===============================================================
+    '   ページの状態
+    '===============================================================
+    ' The page shown (0 to 6), the number of 支出名 rows on pages 1 and 2, and the days of the week
+    ' on page 1 or the six months on page 2.
+    Private mintPage As Integer
+    Private mintRows As Integer
+    Private mdatWeekly(6) As Date
+    ' The date the pages are drawn for, the chosen slot of the trend graph's items, and whether
+    ' that graph shows stacked bars.
+    Private mdatDate As Date
+    Private mintItem As Integer = 1
+    Private mblnStack As Boolean
+    Private mintPrintLine As Integer
+    Private Shared ReadOnly mcolGraph() As Color = {Color.Red, Color.Blue, Color.Green, Color.Orange, Color.Purple, Color.Brown,
+                                                   Color.DeepPink, Color.Teal, Color.Olive, Color.Navy, Color.Gray, Color.Gold}
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        For intButton = 1 To 120
+            AddHandler Me.Controls.Find("btn" & intButton, True)(0).Click, AddressOf btnMeisai_Click
+        Next
+        mdatDate = gdatDate
+        subSetPeriod()
+        subChangeDispZoom(Me)
+        ' Under Mono a ZedGraphControl first shown after its form never paints, so both graphs
+        ' are shown with the form, and the first page, which hides them, is drawn once it is up.
+        zg1.Visible = True
+        zg2.Visible = True
+    End Sub
+
+    Private Sub Form1_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        mintPage = 0
+        subSetUpForm(mdatDate)
+    End Sub
+
+    ''' <summary>The statement's period, dtpS to dtpE, is the first to the last day of mdatDate's month.</summary>
+    Private Sub subSetPeriod()
+        dtpS.Value = DateSerial(mdatDate.Year, mdatDate.Month, 1)
+        dtpE.Value = dtpS.Value.AddMonths(1).AddDays(-1)
+    End Sub
+
+    '===============================================================
+    '   ページの移動
+    '===============================================================
+    Private Sub btnNextPage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNextPage.Click
+        mintPage += 1
+        subSetUpForm(mdatDate)
+    End Sub
+
+    Private Sub btnPrePage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrePage.Click
+        mintPage -= 1
+        subSetUpForm(mdatDate)
+    End Sub
+
+    Private Sub btnMokuji_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMokuji.Click, btnMokuji1.Click, btnMokuji2.Click, btnMokuji3.Click, btnMokuji4.Click, btnMokuji5.Click, btnMokuji6.Click
+        ' btnMokuji goes to the contents, btnMokuji1 to 6 to the page of their number.
+        mintPage = Val(Mid(sender.Name, 10))
+        subSetUpForm(mdatDate)
+    End Sub
+
+    ''' <summary>A week on page 1, a month on the other pages, which also moves the statement's period.</summary>
+    Private Sub btnLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeft.Click, btnRight.Click
+        Dim intStep As Integer = If(sender Is btnLeft, -1, 1)
+        If mintPage = 1 Then
+            mdatDate = mdatDate.AddDays(7 * intStep)
+        Else
+            mdatDate = mdatDate.AddMonths(intStep)
+            subSetPeriod()
+        End If
+        subSetUpForm(mdatDate)
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Form3.Show()
+        Me.Close()
+    End Sub
+
+    '===============================================================
+    '   現金週計表の明細  [ PAGE1 ]
+    '===============================================================
+    ''' <summary>
+    ''' A click on a day's spending cell shows that day's entries of the line beside the cell.
+    ''' </summary>
+    Private Sub dgvMain_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvMain.Click
+        dgvMeisai.Visible = False
+        If mintPage <> 1 OrElse dgvMain.CurrentCell Is Nothing Then Exit Sub
+        Dim cell As DataGridViewCell = dgvMain.CurrentCell
+        If cell.ColumnIndex > 6 Or cell.RowIndex >= mintRows Then Exit Sub
+        Dim dt As DataTable = fncQuery("SELECT 支出明細名, 支出金額 FROM 支出金額 JOIN 支出明細名 " &
+                                       "ON 支出明細名.支出コード = 支出金額.支出コード AND 支出明細名.支出明細コード = 支出金額.支出明細コード " &
+                                       "WHERE 日付 = @day AND 支出金額.支出コード = @code ORDER BY no",
+                                       "@day", mdatWeekly(cell.ColumnIndex), "@code", cell.RowIndex + 1)
+        If dt.Rows.Count = 0 Then Exit Sub
+        dgvMeisai.Rows.Clear()
+        dgvMeisai.ColumnCount = 1
+        dgvMeisai.Columns(0).HeaderText = "金額"
+        dgvMeisai.Columns(0).DefaultCellStyle.Format = "c"
+        For Each row As DataRow In dt.Rows
+            dgvMeisai.Rows(dgvMeisai.Rows.Add(row(1))).HeaderCell.Value = row(0)
+        Next
+        Dim rct As Rectangle = dgvMain.GetCellDisplayRectangle(cell.ColumnIndex, cell.RowIndex, False)
+        dgvMeisai.Location = New Point(dgvMain.Left + rct.Right, dgvMain.Top + rct.Top)
+        dgvMeisai.Height = dgvMeisai.ColumnHeadersHeight + dgvMeisai.RowTemplate.Height * dt.Rows.Count + 2
+        dgvMeisai.Visible = True
+        dgvMeisai.BringToFront()
+        dgvMeisai.Focus()
+    End Sub
+
+    Private Sub dgvMeisai_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvMeisai.KeyDown
+        If e.KeyCode = Keys.Escape Then dgvMeisai.Visible = False
+    End Sub
+
+    '===============================================================
+    '   予算と平均モデル  [ PAGE2 ]
+    '===============================================================
+    ''' <summary>
+    ''' Column 6 gets each 支出コード's 予算, column 7 the mean of the six month columns.
+    ''' </summary>
+    Private Sub subSetYosan()
+        Dim dt As DataTable = fncQuery("SELECT 支出コード, 予算 FROM 予算")
+        For Each row As DataRow In dt.Rows
+            If row(0) <= mintRows Then dgvMain.Item(6, row(0) - 1).Value = row(1)
+        Next
+        For intRow = 0 To dgvMain.RowCount - 1
+            Dim curSum As Decimal = 0
+            For intMonth = 0 To 5
+                If IsNumeric(dgvMain.Item(intMonth, intRow).Value) Then curSum += dgvMain.Item(intMonth, intRow).Value
+            Next
+            dgvMain.Item(7, intRow).Value = curSum / 6
+        Next
+    End Sub
+
+    ''' <summary>An edit of a 予算 cell on page 2 is saved and the column shown again.</summary>
+    Private Sub dgvMain_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvMain.CellEndEdit
+        If mintPage <> 2 Or e.ColumnIndex <> 6 Or e.RowIndex >= mintRows Then Exit Sub
+        If IsNumeric(dgvMain.Item(6, e.RowIndex).Value) Then
+            fncQuery("UPDATE 予算 SET 予算 = @yosan WHERE 支出コード = @code",
+                     "@yosan", CDec(dgvMain.Item(6, e.RowIndex).Value), "@code", e.RowIndex + 1)
+        End If
+        subSetYosan()
+    End Sub
+
+    ''' <summary>The smallest 残高 of pdat's month, 0 when the month has none.</summary>
+    Private Function fncMinZandaka(ByVal pdat As Date) As Decimal
+        Dim datFirst As Date = DateSerial(pdat.Year, pdat.Month, 1)
+        Dim dt As DataTable = fncQuery("SELECT MIN(残高) FROM 残高 WHERE 日付 >= @first AND 日付 < @next",
+                                       "@first", datFirst, "@next", datFirst.AddMonths(1))
+        Return If(IsDBNull(dt.Rows(0)(0)), 0, dt.Rows(0)(0))
+    End Function
+
+    '===============================================================
+    '   支出明細表の印刷  [ PAGE3 ]
+    '===============================================================
+    Private Sub btnPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPreview.Click
+        subSetUpForm(mdatDate)
+        PrintDocument1.PrinterSettings.PrinterName = ComboBox1.Text
+        PrintPreviewDialog1.ShowDialog()
+    End Sub
+
+    Private Sub btnPageSetUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPageSetUp.Click
+        PageSetupDialog1.ShowDialog()
+    End Sub
+
+    Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
+        mintPrintLine = 0
+    End Sub
+
+    ''' <summary>Prints rctMeisai's lines, as many as fit within the margins of each page.</summary>
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim sngY As Single = e.MarginBounds.Top
+        Dim sngHeight As Single = rctMeisai.Font.GetHeight(e.Graphics)
+        Do While mintPrintLine < rctMeisai.Lines.Length AndAlso sngY + sngHeight <= e.MarginBounds.Bottom
+            e.Graphics.DrawString(rctMeisai.Lines(mintPrintLine), rctMeisai.Font, Brushes.Black, e.MarginBounds.Left, sngY)
+            sngY += sngHeight
+            mintPrintLine += 1
+        Loop
+        e.HasMorePages = mintPrintLine < rctMeisai.Lines.Length
+    End Sub
+
+    '===============================================================
+    '   バックアップ  [ PAGE0 ]
+    '===============================================================
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Dim dlg As New SaveFileDialog With {.FileName = "家計簿compactDB.sdf"}
+        If dlg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            IO.File.Copy(New SqlCeConnection(gstrConn).DataSource, dlg.FileName, True)
+        End If
+    End Sub
+
+    Private Sub btnLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoad.Click
+        If MsgBox("現在のデータはバックアップデータで置き換えられます。よろしいですか", MsgBoxStyle.YesNo) = MsgBoxResult.No Then
+            Exit Sub
+        End If
+        Dim dlg As New OpenFileDialog
+        If dlg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            IO.File.Copy(dlg.FileName, New SqlCeConnection(gstrConn).DataSource, True)
+            subSetUpForm(mdatDate)
+        End If
+    End Sub
+
+    '===============================================================
+    '   光熱費等推移グラフ  [ PAGE4 ]
+    '===============================================================
+    ''' <summary>
+    ''' Names the detail buttons, btn(10 × (支出コード - 1) + 支出明細コード) under their 支出名's
+    ''' grb, hiding those without a detail, and lblItem1..8 with the graph's items.
+    ''' </summary>
+    Private Sub SetButton()
+        For intButton = 1 To 120
+            Me.Controls.Find("btn" & intButton, True)(0).Visible = False
+        Next
+        For Each row As DataRow In fncMeisaiNames().Rows
+            Dim btn As Control = Me.Controls.Find("btn" & (10 * (row("支出コード") - 1) + row("支出明細コード")), True)(0)
+            btn.Text = row("支出明細名")
+            btn.Tag = row
+            btn.Visible = True
+            btn.Parent.Text = row("支出名")
+        Next
+        For Each row As DataRow In fncQuery("SELECT no, 支出コード, 支出明細コード FROM 推移グラフ項目 ORDER BY no").Rows
+            subSetItem(row("no"), If(IsDBNull(row("支出コード")), Nothing,
+                Me.Controls.Find("btn" & (10 * (row("支出コード") - 1) + row("支出明細コード")), True)(0).Tag))
+        Next
+    End Sub
+
+    ''' <summary>Puts a detail, or Nothing for none, in slot intNo of the graph's items.</summary>
+    Private Sub subSetItem(ByVal intNo As Integer, ByVal rowMeisai As DataRow)
+        With pnlItem.Controls("lblItem" & intNo)
+            .Tag = rowMeisai
+            .Text = If(rowMeisai Is Nothing, "", rowMeisai("支出名") & "・" & rowMeisai("支出明細名"))
+        End With
+    End Sub
+
+    Private Sub btnItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnItem.Click
+        pnlItem.Visible = True
+        pnlMeisaiName.Visible = True
+        pnlItem.BringToFront()
+        pnlMeisaiName.BringToFront()
+        lblItem_Click(pnlItem.Controls("lblItem" & mintItem), e)
+    End Sub
+
+    Private Sub lblItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblItem1.Click, lblItem2.Click, lblItem3.Click, lblItem4.Click, lblItem5.Click, lblItem6.Click, lblItem7.Click, lblItem8.Click
+        pnlItem.Controls("lblItem" & mintItem).BackColor = Color.Transparent
+        mintItem = Val(Mid(sender.Name, 8))
+        sender.BackColor = Color.LightSkyBlue
+    End Sub
+
+    Private Sub btnMeisai_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        subSetItem(mintItem, sender.Tag)
+    End Sub
+
+    Private Sub btnItemDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnItemDelete.Click
+        subSetItem(mintItem, Nothing)
+    End Sub
+
+    ''' <summary>OK saves the eight slots to 推移グラフ項目 and draws the graph with them.</summary>
+    Private Sub btnItemClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnItemClose.Click
+        For intNo = 1 To 8
+            Dim rowMeisai As DataRow = pnlItem.Controls("lblItem" & intNo).Tag
+            fncQuery("UPDATE 推移グラフ項目 SET 支出コード = @code, 支出明細コード = @meisai WHERE no = @no",
+                     "@code", If(rowMeisai Is Nothing, DBNull.Value, rowMeisai("支出コード")),
+                     "@meisai", If(rowMeisai Is Nothing, DBNull.Value, rowMeisai("支出明細コード")), "@no", intNo)
+        Next
+        pnlItem.Visible = False
+        pnlMeisaiName.Visible = False
+        subSetUpForm(mdatDate)
+    End Sub
+
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        pnlItem.Visible = False
+        pnlMeisaiName.Visible = False
+        SetButton()
+    End Sub
+
+    Private Sub btnGraph_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGraph.Click
+        mblnStack = Not mblnStack
+        btnGraph.Text = If(mblnStack, "折れ線グラフ", "積層グラフ")
+        Create_LineGraph(zg1, mdatDate)
+    End Sub
+
+    ''' <summary>The graph's x axis: the 12 months up to pdat's month, oldest first.</summary>
+    Private Shared Sub subSetMonthAxis(ByVal myPane As GraphPane, ByVal pdat As Date)
+        Dim strMonths(11) As String
+        For intMonth = 0 To 11
+            strMonths(intMonth) = pdat.AddMonths(intMonth - 11).Month & "月"
+        Next
+        myPane.CurveList.Clear()
+        myPane.XAxis.Title.Text = "月"
+        myPane.YAxis.Title.Text = "金額(円)"
+        myPane.XAxis.Type = AxisType.Text
+        myPane.XAxis.Scale.TextLabels = strMonths
+    End Sub
+
+    ''' <summary>
+    ''' One line, or one stacked bar, per item of 推移グラフ項目: that detail's 支出金額 and 引落金額
+    ''' in each of the 12 months up to pdat's month.
+    ''' </summary>
+    Private Sub Create_LineGraph(ByVal zgc As ZedGraphControl, ByVal pdat As Date)
+        Dim myPane As GraphPane = zgc.GraphPane
+        Dim intFirst As Integer = pdat.Year * 12 + pdat.Month - 11
+        subSetMonthAxis(myPane, pdat)
+        myPane.Title.Text = "光熱費等推移グラフ"
+        myPane.BarSettings.Type = BarType.Stack
+        For Each row As DataRow In fncQuery("SELECT 推移グラフ項目.no, 推移グラフ項目.支出コード, 推移グラフ項目.支出明細コード, 支出明細名 " &
+                                            "FROM 推移グラフ項目 JOIN 支出明細名 ON 支出明細名.支出コード = 推移グラフ項目.支出コード " &
+                                            "AND 支出明細名.支出明細コード = 推移グラフ項目.支出明細コード ORDER BY 推移グラフ項目.no").Rows
+            Dim dblValues(11) As Double
+            For Each rowSum As DataRow In fncQuery(
+                    "SELECT DATEPART(year, 日付) * 12 + DATEPART(month, 日付), SUM(支出金額) FROM 支出金額 " &
+                    "WHERE 支出コード = @code AND 支出明細コード = @meisai AND 日付 >= @first AND 日付 < @next " &
+                    "GROUP BY DATEPART(year, 日付) * 12 + DATEPART(month, 日付) " &
+                    "UNION ALL SELECT 年 * 12 + 月, SUM(引落金額) FROM 引落金額 " &
+                    "WHERE 支出コード = @code AND 支出明細コード = @meisai AND 年 * 12 + 月 BETWEEN @firstmonth AND @lastmonth GROUP BY 年 * 12 + 月",
+                    "@code", row(1), "@meisai", row(2), "@first", DateSerial(pdat.Year, pdat.Month - 11, 1),
+                    "@next", DateSerial(pdat.Year, pdat.Month + 1, 1), "@firstmonth", intFirst, "@lastmonth", intFirst + 11).Rows
+                dblValues(rowSum(0) - intFirst) += rowSum(1)
+            Next
+            If mblnStack Then
+                myPane.AddBar(row(3), Nothing, dblValues, mcolGraph(row(0) - 1))
+            Else
+                myPane.AddCurve(row(3), Nothing, dblValues, mcolGraph(row(0) - 1), SymbolType.Circle)
+            End If
+        Next
+        zgc.AxisChange()
+        zgc.Invalidate()
+    End Sub
+
+    '===============================================================
+    '   最低残高推移グラフ  [ PAGE5 ]
+    '===============================================================
+    ''' <summary>
+    ''' A bar for each of the 12 months up to pdat's month with its smallest 残高, coloured from
+    ''' red for the lowest to green for the highest.
+    ''' </summary>
+    Private Sub CreateGraph_GradientByZBars(ByVal zgc As ZedGraphControl, ByVal pdat As Date)
+        Dim myPane As GraphPane = zgc.GraphPane
+        Dim list As New PointPairList
+        subSetMonthAxis(myPane, pdat)
+        myPane.Title.Text = "最低残高推移グラフ"
+        For intMonth = 0 To 11
+            Dim curZandaka As Decimal = fncMinZandaka(pdat.AddMonths(intMonth - 11))
+            list.Add(intMonth + 1, curZandaka, curZandaka)
+        Next
+        Dim bar As BarItem = myPane.AddBar("最低残高", list, Color.Blue)
+        bar.Bar.Fill = New Fill(New Color() {Color.Red, Color.Yellow, Color.Green})
+        bar.Bar.Fill.Type = FillType.GradientByZ
+        bar.Bar.Fill.RangeMin = list.Min(Function(point) point.Z)
+        bar.Bar.Fill.RangeMax = list.Max(Function(point) point.Z)
+        zgc.AxisChange()
+        zgc.Invalidate()
+    End Sub
+
+    '===============================================================
+    '   支出内訳円グラフ  [ PAGE6 ]
+    '===============================================================
+    ''' <summary>A slice for each 支出名 of codes 1 to 11: its 支出金額 and 引落金額 in pdat's month.</summary>
+    Private Sub Create_PieChart(ByVal zgc As ZedGraphControl, ByVal pdat As Date)
+        Dim myPane As GraphPane = zgc.GraphPane
+        myPane.CurveList.Clear()
+        myPane.Title.Text = "支出内訳円グラフ　" & Format(pdat, "yyyy年M月")
+        For Each row As DataRow In fncQuery(
+                "SELECT 支出名.支出コード, 支出名, " &
+                "(SELECT IFNULL(SUM(支出金額), 0) FROM 支出金額 WHERE 支出コード = 支出名.支出コード AND DATEPART(year, 日付) = @year AND DATEPART(month, 日付) = @month) + " &
+                "(SELECT IFNULL(SUM(引落金額), 0) FROM 引落金額 WHERE 支出コード = 支出名.支出コード AND 年 = @year AND 月 = @month) " &
+                "FROM 支出名 WHERE 支出名.支出コード <= 11 ORDER BY 支出名.支出コード",
+                "@year", pdat.Year, "@month", pdat.Month).Rows
+            myPane.AddPieSlice(row(2), mcolGraph(row(0) - 1), 0, row(1))
+        Next
+        zgc.AxisChange()
+        zgc.Invalidate()
     End Sub
 End Class

@@ -89,8 +89,9 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Saves the day's rows, given a 支出名, a 支出明細名 and a numeric amount each, and its 残高 row.
-    ''' A row taken out of the grid is deleted; a new one takes the day's next no.
+    ''' Saves the day's rows, given a 支出名, a 支出明細名 and a numeric amount each, and its 残高 row,
+    ''' whose 引出 and 預入 are 0 when empty, as the weekly table reckons with them. A row taken out
+    ''' of the grid is deleted; a new one takes the day's next no.
     ''' </summary>
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Dim strFault As String = fncGridFault(dgvShishutsu, mdtNames, 2)
@@ -114,7 +115,7 @@ Public Class Form2
                     "UPDATE 残高 SET 残高 = @zandaka, 引出 = @hikidashi, 預入 = @azukeire WHERE 日付 = @day",
                     "INSERT INTO 残高 (日付, 残高, 引出, 預入) VALUES (@day, @zandaka, @hikidashi, @azukeire)"),
                  "@day", dtpDate.Value.Date, "@zandaka", fncValue(txtZandaka.Text),
-                 "@hikidashi", fncValue(txtHikidashi.Text), "@azukeire", fncValue(txtAzukeire.Text))
+                 "@hikidashi", fncAmount(txtHikidashi.Text), "@azukeire", fncAmount(txtAzukeire.Text))
         subSetUpForm()
     End Sub
 

@@ -733,6 +733,11 @@ lblError:
         Me.Close()
     End Sub
 
+    Private Sub cmdForm1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdForm1.Click
+        Form1.Show()
+        Me.Hide()
+    End Sub
+
     Private Sub btnBank_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBank.Click
         Form18.Show()
         Me.Hide()

@@ -126,6 +126,14 @@ Module Module1
     End Function
 
     ''' <summary>
+    ''' The length of a string in bytes of Shift_JIS, where a full-width character takes two: the
+    ''' width it fills in a fixed-pitch Japanese font.
+    ''' </summary>
+    Public Function LenB(ByVal str As String) As Integer
+        Return System.Text.Encoding.GetEncoding(932).GetByteCount(str)
+    End Function
+
+    ''' <summary>
     ''' Fits a form laid out for 1280x800 to the screen: each control's place, size and font are
     ''' scaled by gZoomX and gZoomY, and the form's own controls move down by gTop.
     ''' </summary>

@@ -13,6 +13,8 @@ Public MustInherit Class ProgramTest
 
     Protected ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
     Protected ReadOnly Said As New List(Of String)
+    ' The file a file dialog is given.
+    Protected FileAnswer As String
     Private ReadOnly _answers As New Queue(Of DialogResult)
     Private WithEvents _timer As New Timer With {.Interval = 50}
 
@@ -73,34 +75,54 @@ Public MustInherit Class ProgramTest
         Next
     End Sub
 
+    ''' <summary>Calls a control's protected On... method, as the user's action on it does.</summary>
+    Protected Shared Sub Raise(control As Object, method As String, args As EventArgs)
+        control.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).
+            Invoke(control, {args})
+    End Sub
+
     ''' <summary>Raises a mouse press on a control, as a click on it does.</summary>
     Protected Shared Sub Press(control As Control, Optional button As MouseButtons = MouseButtons.Left)
-        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).
-            Invoke(control, {New MouseEventArgs(button, 1, 5, 5, 0)})
+        Raise(control, "OnMouseDown", New MouseEventArgs(button, 1, 5, 5, 0))
     End Sub
 
     ''' <summary>Raises a key press on a control.</summary>
     Protected Shared Sub Key(control As Control, keys As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).
-            Invoke(control, {New KeyEventArgs(keys)})
+        Raise(control, "OnKeyDown", New KeyEventArgs(keys))
     End Sub
 
     ''' <summary>Chooses an item of a combo box as a user does.</summary>
     Protected Shared Sub Choose(combo As ComboBox, index As Integer)
         combo.SelectedIndex = index
-        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).
-            Invoke(combo, {EventArgs.Empty})
+        Raise(combo, "OnSelectionChangeCommitted", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Lets the forms handle the messages posted to them.</summary>
+    Protected Shared Sub Pump()
+        For intTimes = 1 To 5
+            Application.DoEvents()
+        Next
     End Sub
 
     Private Sub _timer_Tick(sender As Object, e As EventArgs) Handles _timer.Tick
         Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
         If dialog Is Nothing Then Return
         Dim result = If(_answers.Count > 0, _answers.Dequeue(), DialogResult.Cancel)
+        Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
         If TypeOf dialog Is Form17 Then
             Said.Add(CType(dialog, Form17).lblMessage.Text)
             CType(dialog, Form17).btnOK.PerformClick()
+        ElseIf dialog.GetType().Name = "MessageBoxForm" Then
+            Said.Add(CStr(dialog.GetType().GetField("msgbox_text", flags).GetValue(dialog)))
+            dialog.DialogResult = result
+        ElseIf dialog.GetType().Name = "DialogForm" Then
+            ' Mono's file dialog: the file name is typed in and its open or save button pressed.
+            Dim fileDialog = dialog.GetType().GetField("owner", flags).GetValue(dialog)
+            Said.Add(fileDialog.GetType().Name)
+            GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(fileDialog).Text = FileAnswer
+            GetType(FileDialog).GetMethod("OnClickOpenSaveButton", flags).Invoke(fileDialog, {Nothing, EventArgs.Empty})
         Else
-            Said.Add(CStr(dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)))
+            Said.Add(dialog.GetType().Name)
             dialog.DialogResult = result
         End If
     End Sub

@@ -131,9 +131,9 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property _2() As System.Drawing.Bitmap
+        Friend ReadOnly Property _2＿家財() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("_2"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("_2＿家財"), System.Drawing.Bitmap)
             End Get
         End Property
 

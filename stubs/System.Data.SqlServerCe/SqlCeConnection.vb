@@ -4,6 +4,7 @@ Public Class SqlCeConnection
     Inherits DbConnection
 
     Private _connectionString As String = ""
+    Private _file As String = ""
     Friend ReadOnly Inner As New SqliteConnection()
 
     Shared Sub New()
@@ -32,8 +33,8 @@ Public Class SqlCeConnection
             If Not builder.ContainsKey("Data Source") Then Return
             Dim folder = TryCast(AppDomain.CurrentDomain.GetData("DataDirectory"), String)
             If folder Is Nothing Then folder = AppDomain.CurrentDomain.BaseDirectory
-            Dim file = CStr(builder("Data Source")).Replace("|DataDirectory|", folder.TrimEnd("/"c, "\"c) & "\")
-            Inner.ConnectionString = "Data Source=" & file.Replace("\"c, IO.Path.DirectorySeparatorChar) & ";FailIfMissing=True"
+            _file = CStr(builder("Data Source")).Replace("|DataDirectory|", folder.TrimEnd("/"c, "\"c) & "\").Replace("\"c, IO.Path.DirectorySeparatorChar)
+            Inner.ConnectionString = "Data Source=" & _file & ";FailIfMissing=True"
         End Set
     End Property
 
@@ -43,9 +44,10 @@ Public Class SqlCeConnection
         End Get
     End Property
 
+    ''' <summary>The path of the database file.</summary>
     Public Overrides ReadOnly Property DataSource As String
         Get
-            Return Inner.DataSource
+            Return _file
         End Get
     End Property
 
