@@ -71,10 +71,7 @@ Public Class Form18
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Dim intYear As Integer = dtpMonth.Value.Year
         Dim intMonth As Integer = dtpMonth.Value.Month
-        Dim strFault As String = fncGridFault(dgvHikiotoshi, mdtNames, 3)
-        For Each txt As TextBox In {txtZandaka, txtHikidashi, txtAzukeire}
-            If txt.Text <> "" And Not IsNumeric(txt.Text) Then strFault = "金額は数字で入力してください"
-        Next
+        Dim strFault As String = fncGridFault(dgvHikiotoshi, mdtNames, 3, txtZandaka, txtHikidashi, txtAzukeire)
         For Each gridRow As DataGridViewRow In dgvHikiotoshi.Rows
             If gridRow.IsNewRow Then Continue For
             Dim value As Object = gridRow.Cells(2).Value

@@ -94,10 +94,7 @@ Public Class Form2
     ''' of the grid is deleted; a new one takes the day's next no.
     ''' </summary>
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        Dim strFault As String = fncGridFault(dgvShishutsu, mdtNames, 2)
-        For Each txt As TextBox In {txtHikidashi, txtAzukeire, txtZandaka}
-            If txt.Text <> "" And Not IsNumeric(txt.Text) Then strFault = "金額は数字で入力してください"
-        Next
+        Dim strFault As String = fncGridFault(dgvShishutsu, mdtNames, 2, txtHikidashi, txtAzukeire, txtZandaka)
         If strFault <> "" Then
             MsgBox(strFault, MsgBoxStyle.Exclamation)
             Exit Sub

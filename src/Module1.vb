@@ -82,10 +82,12 @@ Module Module1
     End Sub
 
     ''' <summary>
-    ''' The first fault in an input grid, "" where there is none: each row needs a 支出名 and a
-    ''' 支出明細名 that pair, and a number in column intAmount.
+    ''' The first fault in an input window, "" where there is none: each grid row needs a 支出名 and
+    ''' a 支出明細名 that pair, and a number in column intAmount; each amount box is empty or a number.
     ''' </summary>
-    Public Function fncGridFault(ByVal dgv As DataGridView, ByVal dtNames As DataTable, ByVal intAmount As Integer) As String
+    Public Function fncGridFault(ByVal dgv As DataGridView, ByVal dtNames As DataTable, ByVal intAmount As Integer,
+                                 ByVal ParamArray txtAmounts() As TextBox) As String
+        If txtAmounts.Any(Function(txt) txt.Text <> "" And Not IsNumeric(txt.Text)) Then Return "金額は数字で入力してください"
         For Each gridRow As DataGridViewRow In dgv.Rows
             If gridRow.IsNewRow Then Continue For
             If fncMeisaiRow(dtNames, gridRow.Cells(0).Value, gridRow.Cells(1).Value) Is Nothing Then Return "支出名と支出明細名を選んでください"
