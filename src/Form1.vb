@@ -714,7 +714,10 @@ Partial Public Class Form1
         subSetUpForm(mdatDate)
     End Sub
 
+    ''' <summary>The calendar is redrawn, as a backup loaded here may have changed its notes.</summary>
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Form3.subSetUpForm()
+        Form3.subDaySelect()
         Form3.Show()
         Me.Close()
     End Sub

@@ -665,7 +665,7 @@ lblError:
     ''' day number and, in lbl1..37, that day's note on its colour; cells outside the month are
     ''' hidden. cboDisplay lists the year before and after the month.
     ''' </summary>
-    Private Sub subSetUpForm()
+    Friend Sub subSetUpForm()
         Dim datFirst As Date = DateSerial(gdatDate.Year, gdatDate.Month, 1)
         Dim intOffset As Integer = Weekday(datFirst) - 1
         Dim daGet As DataTable = fncQuery("SELECT 日付, テキスト, 背景色 FROM スケジュール WHERE 日付 >= @first AND 日付 < @next",
@@ -696,7 +696,7 @@ lblError:
     ''' Shows gdatDate in grbToday with the note and colour its cell holds, and loads them into the
     ''' editor.
     ''' </summary>
-    Private Sub subDaySelect()
+    Friend Sub subDaySelect()
         Dim intCell As Integer = gdatDate.Day + Weekday(DateSerial(gdatDate.Year, gdatDate.Month, 1)) - 1
         Dim lbl As Control = Me.Controls("GroupBox" & intCell).Controls("lbl" & intCell)
         grbToday.Text = gdatDate.Day

@@ -132,12 +132,13 @@ Public Class StatisticsTests
     <Fact>
     Public Sub BackupIsSavedAndLoadedBackOverTheData()
         Dim stats = OpenStatistics()
+        Sql("INSERT INTO スケジュール VALUES ('2026-12-15 00:00:00', '戻る', -1)")
         FileAnswer = IO.Path.Combine(Folder, "backup.sdf")
         stats.btnSave.PerformClick()
         Assert.Equal("SaveFileDialog", Said.Last())
         Assert.True(IO.File.Exists(FileAnswer))
 
-        Sql("DELETE FROM 支出金額")
+        Sql("DELETE FROM 支出金額; DELETE FROM スケジュール")
         Answer(DialogResult.No)
         stats.btnLoad.PerformClick()
         Assert.Equal(0, Query("SELECT * FROM 支出金額").Rows.Count)
@@ -145,6 +146,9 @@ Public Class StatisticsTests
         stats.btnLoad.PerformClick()
         Assert.Equal("OpenFileDialog", Said.Last())
         Assert.Equal(5, Query("SELECT * FROM 支出金額").Rows.Count)
+        Assert.Equal("", Forms.Form3.lblToday.Text)
+        stats.btnClose.PerformClick()
+        Assert.Equal("戻る", Forms.Form3.lblToday.Text)
     End Sub
 
     <Fact>
