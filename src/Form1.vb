@@ -857,17 +857,21 @@ Partial Public Class Form1
             Me.Controls.Find("btn" & intButton, True)(0).Visible = False
         Next
         For Each row As DataRow In fncMeisaiNames().Rows
-            Dim btn As Control = Me.Controls.Find("btn" & (10 * (row("支出コード") - 1) + row("支出明細コード")), True)(0)
+            Dim btn As Control = fncMeisaiButton(row)
             btn.Text = row("支出明細名")
             btn.Tag = row
             btn.Visible = True
             btn.Parent.Text = row("支出名")
         Next
         For Each row As DataRow In fncQuery("SELECT no, 支出コード, 支出明細コード FROM 推移グラフ項目 ORDER BY no").Rows
-            subSetItem(row("no"), If(IsDBNull(row("支出コード")), Nothing,
-                Me.Controls.Find("btn" & (10 * (row("支出コード") - 1) + row("支出明細コード")), True)(0).Tag))
+            subSetItem(row("no"), If(IsDBNull(row("支出コード")), Nothing, fncMeisaiButton(row).Tag))
         Next
     End Sub
+
+    ''' <summary>The detail button of a row's 支出コード and 支出明細コード.</summary>
+    Private Function fncMeisaiButton(ByVal row As DataRow) As Control
+        Return Me.Controls.Find("btn" & (10 * (row("支出コード") - 1) + row("支出明細コード")), True)(0)
+    End Function
 
     ''' <summary>Puts a detail, or Nothing for none, in slot intNo of the graph's items.</summary>
     Private Sub subSetItem(ByVal intNo As Integer, ByVal rowMeisai As DataRow)

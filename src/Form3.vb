@@ -656,7 +656,7 @@ lblError:
         ' Each day cell, and the note label inside it, chooses its day.
         For intCell = 1 To 37
             AddHandler Me.Controls("GroupBox" & intCell).MouseDown, AddressOf Day_MouseDown
-            AddHandler Me.Controls("GroupBox" & intCell).Controls("lbl" & intCell).MouseDown, AddressOf Day_MouseDown
+            AddHandler fncCellLabel(intCell).MouseDown, AddressOf Day_MouseDown
         Next
     End Sub
 
@@ -675,11 +675,11 @@ lblError:
             Dim datDay As Date = datFirst.AddDays(intCell - 1 - intOffset)
             Me.Controls("GroupBox" & intCell).Visible = (datDay.Month = datFirst.Month)
             Me.Controls("GroupBox" & intCell).Text = datDay.Day
-            Me.Controls("GroupBox" & intCell).Controls("lbl" & intCell).Text = ""
-            Me.Controls("GroupBox" & intCell).Controls("lbl" & intCell).BackColor = Color.White
+            fncCellLabel(intCell).Text = ""
+            fncCellLabel(intCell).BackColor = Color.White
         Next
         For Each row As DataRow In daGet.Rows
-            With Me.Controls("GroupBox" & (row("日付").Day + intOffset)).Controls("lbl" & (row("日付").Day + intOffset))
+            With fncCellLabel(row("日付").Day + intOffset)
                 .Text = row("テキスト").ToString
                 .BackColor = Color.FromArgb(row("背景色"))
             End With
@@ -692,13 +692,18 @@ lblError:
         cboDisplay.SelectedIndex = 12
     End Sub
 
+    ''' <summary>The note label lbl1..37 inside day cell GroupBox1..37.</summary>
+    Private Function fncCellLabel(ByVal intCell As Integer) As Control
+        Return Me.Controls("GroupBox" & intCell).Controls("lbl" & intCell)
+    End Function
+
     ''' <summary>
     ''' Shows gdatDate in grbToday with the note and colour its cell holds, and loads them into the
     ''' editor.
     ''' </summary>
     Friend Sub subDaySelect()
         Dim intCell As Integer = gdatDate.Day + Weekday(DateSerial(gdatDate.Year, gdatDate.Month, 1)) - 1
-        Dim lbl As Control = Me.Controls("GroupBox" & intCell).Controls("lbl" & intCell)
+        Dim lbl As Control = fncCellLabel(intCell)
         grbToday.Text = gdatDate.Day
         lblToday.Text = lbl.Text
         lblToday.BackColor = lbl.BackColor
