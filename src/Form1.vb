@@ -799,8 +799,10 @@ Partial Public Class Form1
     '   支出明細表の印刷  [ PAGE3 ]
     '===============================================================
     Private Sub btnPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPreview.Click
+        Dim strPrinter As String = ComboBox1.Text
         subSetUpForm(mdatDate)
-        PrintDocument1.PrinterSettings.PrinterName = ComboBox1.Text
+        ComboBox1.Text = strPrinter
+        PrintDocument1.PrinterSettings.PrinterName = strPrinter
         PrintPreviewDialog1.ShowDialog()
     End Sub
 
@@ -1003,18 +1005,18 @@ Partial Public Class Form1
     '===============================================================
     '   支出内訳円グラフ  [ PAGE6 ]
     '===============================================================
-    ''' <summary>A slice for each 支出名 of codes 1 to 11: its 支出金額 and 引落金額 in pdat's month.</summary>
+    ''' <summary>A slice for each 支出名 of codes 1 to 11 with an amount, its 支出金額 and 引落金額, in pdat's month.</summary>
     Private Sub Create_PieChart(ByVal zgc As ZedGraphControl, ByVal pdat As Date)
         Dim myPane As GraphPane = zgc.GraphPane
         myPane.CurveList.Clear()
         myPane.Title.Text = "支出内訳円グラフ　" & Format(pdat, "yyyy年M月")
         For Each row As DataRow In fncQuery(
                 "SELECT 支出名.支出コード, 支出名, " &
-                "(SELECT IFNULL(SUM(支出金額), 0) FROM 支出金額 WHERE 支出コード = 支出名.支出コード AND DATEPART(year, 日付) = @year AND DATEPART(month, 日付) = @month) + " &
-                "(SELECT IFNULL(SUM(引落金額), 0) FROM 引落金額 WHERE 支出コード = 支出名.支出コード AND 年 = @year AND 月 = @month) " &
+                "(SELECT COALESCE(SUM(支出金額), 0) FROM 支出金額 WHERE 支出コード = 支出名.支出コード AND DATEPART(year, 日付) = @year AND DATEPART(month, 日付) = @month) + " &
+                "(SELECT COALESCE(SUM(引落金額), 0) FROM 引落金額 WHERE 支出コード = 支出名.支出コード AND 年 = @year AND 月 = @month) " &
                 "FROM 支出名 WHERE 支出名.支出コード <= 11 ORDER BY 支出名.支出コード",
                 "@year", pdat.Year, "@month", pdat.Month).Rows
-            myPane.AddPieSlice(row(2), mcolGraph(row(0) - 1), 0, row(1))
+            If row(2) <> 0 Then myPane.AddPieSlice(row(2), mcolGraph(row(0) - 1), 0, row(1))
         Next
         zgc.AxisChange()
         zgc.Invalidate()

@@ -80,7 +80,7 @@ Public Class Form2
         If e.ColumnIndex = 1 Then subSetMeisaiList(dgvShishutsu, mdtNames, e.RowIndex)
     End Sub
 
-    Private Sub dgvShishutsu_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvShishutsu.CellValueChanged
+    Private Sub dgvShishutsu_CellValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvShishutsu.CellValueChanged, dgvShishutsu.RowsRemoved
         subProposeZandaka()
     End Sub
 

@@ -766,9 +766,11 @@ lblError:
     End Sub
 
     ''' <summary>
-    ''' Item 12 is the month shown, so the chosen item is that many months away.
+    ''' Item 12 is the month shown, so the chosen item is that many months away; a click that
+    ''' chooses no item leaves the month.
     ''' </summary>
-    Private Sub cboDisplay_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboDisplay.SelectionChangeCommitted
+    Private Sub cboDisplay_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboDisplay.SelectionChangeCommitted, cboDisplay.Click
+        If cboDisplay.SelectedIndex = -1 Then Exit Sub
         gdatDate = gdatDate.AddMonths(cboDisplay.SelectedIndex - 12)
         subSetUpForm()
         subDaySelect()

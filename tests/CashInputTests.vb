@@ -56,6 +56,11 @@ Public Class CashInputTests
         cash.txtHikidashi.Text = "10000"
         cash.txtAzukeire.Text = "5000"
         Assert.Equal("57000", cash.txtZandaka.Text)
+        cash.dgvShishutsu.Rows(0).Selected = True
+        Key(cash.dgvShishutsu, Keys.Delete)
+        Assert.Equal("58000", cash.txtZandaka.Text)
+        cash.btnSave.PerformClick()
+        Assert.Equal(58000, Query("SELECT 残高 FROM 残高 WHERE 日付 = '2026-12-08 00:00:00'").Rows(0)(0))
 
         cash.dtpDate.Value = #12/9/2026#
         AddRow(cash, "食費", "外食", "1000")

@@ -61,5 +61,13 @@ Public Class MainWindowTests
         Assert.Equal(#1/15/2026#, gdatDate)
         Assert.Equal("2026年1月", main.cboDisplay.Text)
         Assert.Equal("1", main.GroupBox5.Text)
+        main.cboDisplay.SelectedIndex = 13
+        Raise(main.cboDisplay, "OnClick", EventArgs.Empty)
+        Assert.Equal(#2/15/2026#, gdatDate)
+        ' Text typed into the box leaves no item selected.
+        main.cboDisplay.SelectedIndex = -1
+        Raise(main.cboDisplay, "OnClick", EventArgs.Empty)
+        Assert.Equal(#2/15/2026#, gdatDate)
+        Assert.Equal("1", main.GroupBox1.Text)
     End Sub
 End Class

@@ -118,8 +118,11 @@ Public Class StatisticsTests
         Assert.Contains("□収支　　　　　･･\243,700", lines)
 
         stats.dtpS.Value = #12/6/2026#
+        stats.ComboBox1.Text = "PDF2"
         stats.btnPreview.PerformClick()
         Assert.Equal("PrintPreviewDialog", Said.Last())
+        Assert.Equal("PDF2", stats.ComboBox1.Text)
+        Assert.Equal("PDF2", stats.PrintDocument1.PrinterSettings.PrinterName)
         Assert.Contains("□光熱" & Space(10) & "････････\0", stats.rctMeisai.Lines)
         Assert.Contains("□支出計　　　　････\2,300", stats.rctMeisai.Lines)
 
@@ -194,9 +197,9 @@ Public Class StatisticsTests
         Assert.Equal(FillType.GradientByZ, CType(bars, BarItem).Bar.Fill.Type)
 
         stats.btnNextPage.PerformClick()
-        Dim slices = stats.zg2.GraphPane.CurveList.Cast(Of PieItem)()
-        Assert.Equal(11, slices.Count)
-        Assert.Equal("食費:2300|光熱:4000|保険:0", String.Join("|", {"食費", "光熱", "保険"}.
-                     Select(Function(name) name & ":" & slices.Single(Function(s) s.Label.Text = name).Value)))
+        Assert.Equal("食費:2300|光熱:4000", String.Join("|", stats.zg2.GraphPane.CurveList.Cast(Of PieItem)().
+                     Select(Function(s) s.Label.Text & ":" & s.Value)))
+        stats.btnRight.PerformClick()
+        Assert.Empty(stats.zg2.GraphPane.CurveList)
     End Sub
 End Class
