@@ -80,11 +80,7 @@ Public Class Form2
         If e.ColumnIndex = 1 Then subSetMeisaiList(dgvShishutsu, mdtNames, e.RowIndex)
     End Sub
 
-    Private Sub dgvShishutsu_CellValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvShishutsu.CellValueChanged, dgvShishutsu.RowsRemoved
-        subProposeZandaka()
-    End Sub
-
-    Private Sub txtHikidashi_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtHikidashi.TextChanged, txtAzukeire.TextChanged
+    Private Sub subAmountChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgvShishutsu.CellValueChanged, dgvShishutsu.RowsRemoved, txtHikidashi.TextChanged, txtAzukeire.TextChanged
         subProposeZandaka()
     End Sub
 

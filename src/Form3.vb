@@ -753,14 +753,8 @@ lblError:
         Me.Hide()
     End Sub
 
-    Private Sub btnLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeft.Click
-        gdatDate = gdatDate.AddMonths(-1)
-        subSetUpForm()
-        subDaySelect()
-    End Sub
-
-    Private Sub btnRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRight.Click
-        gdatDate = gdatDate.AddMonths(1)
+    Private Sub btnLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeft.Click, btnRight.Click
+        gdatDate = gdatDate.AddMonths(If(sender Is btnLeft, -1, 1))
         subSetUpForm()
         subDaySelect()
     End Sub
