@@ -192,7 +192,7 @@ Partial Public Class Form1
                             .Item(dt3.Rows(intrec)(4).Subtract(selectdate.Date).Days, mintRows).Value = dt3.Rows(intrec)(2)
                         Else
                             ' A missing withdrawal or deposit is shown blank. The totals below
-                            ' treat it as 0 through IsNumeric.
+                            ' treat it as 0 through IsNumeric, and the daily 収支 as 0 too.
                             .Item(dt3.Rows(intrec)(4).Subtract(selectdate.Date).Days, mintRows).Value = DBNull.Value
                         End If
 
@@ -210,7 +210,8 @@ Partial Public Class Form1
                             ' and balance 6000 give -7000. It is set only when both balances
                             ' exist; otherwise the cell stays 0.
                             .Item(dt3.Rows(intrec)(4).Subtract(selectdate.Date).Days, mintRows + 2).Value = _
-                                -(dt3.Rows(intrec)(1) + dt3.Rows(intrec)(2) - dt3.Rows(intrec)(3) - dt3.Rows(intrec)(0))
+                                -(dt3.Rows(intrec)(1) + If(IsDBNull(dt3.Rows(intrec)(2)), 0, dt3.Rows(intrec)(2)) _
+                                  - If(IsDBNull(dt3.Rows(intrec)(3)), 0, dt3.Rows(intrec)(3)) - dt3.Rows(intrec)(0))
                         Else
                             .Item(dt3.Rows(intrec)(4).Subtract(selectdate.Date).Days, mintRows + 2).Value = 0
                         End If
@@ -455,7 +456,7 @@ Partial Public Class Form1
                     '***  項目の金額を取得　（支出額発生日基準）
                     strSql = "SELECT 支出明細コード, SUM(支出金額) " _
                                 & "FROM 支出金額 WHERE 日付>='" _
-                                & dtpS.Value _
+                                & dtpS.Value.Date _
                                 & "'  AND 日付<='" _
                                 & dtpE.Value _
                                 & "'  AND 支出コード=" _

@@ -95,39 +95,41 @@ Partial Public Class Form3
                 cmd = cn.CreateCommand
                 da = New System.Data.SqlServerCe.SqlCeDataAdapter(cmd)
                 cn.Open()
-
-                ' The day key is the first 10 characters of gdatDate's text. The select, update,
-                ' insert and delete all use the same slice, so changing it in one place stops rows
-                ' from matching.
-                msg = "SELECT * FROM スケジュール WHERE 日付='" & Strings.Left(gdatDate, 10) & "'"
-                cmd.CommandText = msg
-                da.Fill(daDate)
-                ' Checking first keeps one row per day: an existing row is updated, otherwise a
-                ' new one is inserted.
-                If daDate.Rows.Count > 0 Then
-                    ' The colour is stored as a signed ARGB integer, for example Color.White gives
-                    ' -1.
-                    msg = "UPDATE スケジュール SET テキスト = @text" & _
-                            ", 背景色 = " & CInt(txtToday.BackColor.ToArgb) & _
-                            " WHERE 日付 ='" & Strings.Left(gdatDate, 10) & "'"
-                Else
-                    msg = "INSERT スケジュール (テキスト, 背景色, 日付) " & _
-                          " VALUES(@text," & CInt(txtToday.BackColor.ToArgb) & ",'" & _
-                               Strings.Left(gdatDate, 10) & "')"
-                End If
-                cmd.CommandText = msg
-                ' The note text goes in as a parameter, so quotes and line breaks in it reach the
-                ' table unchanged.
-                cmd.Parameters.AddWithValue("@text", txtToday.Text)
-                ' Fill runs the update or insert on the open connection; daSave gets no rows back.
-                da.Fill(daSave)
-                txtToday.Visible = False
-                lblToday.Visible = True
-                lblToday.Text = txtToday.Text
-                pnlColor.Visible = False
-                cn.Close()
-                cmd.Dispose()
-                cn.Dispose()
+                Try
+                    ' The day key is the first 10 characters of gdatDate's text. The select, update,
+                    ' insert and delete all use the same slice, so changing it in one place stops rows
+                    ' from matching.
+                    msg = "SELECT * FROM スケジュール WHERE 日付='" & Strings.Left(gdatDate, 10) & "'"
+                    cmd.CommandText = msg
+                    da.Fill(daDate)
+                    ' Checking first keeps one row per day: an existing row is updated, otherwise a
+                    ' new one is inserted.
+                    If daDate.Rows.Count > 0 Then
+                        ' The colour is stored as a signed ARGB integer, for example Color.White gives
+                        ' -1.
+                        msg = "UPDATE スケジュール SET テキスト = @text" & _
+                                ", 背景色 = " & CInt(txtToday.BackColor.ToArgb) & _
+                                " WHERE 日付 ='" & Strings.Left(gdatDate, 10) & "'"
+                    Else
+                        msg = "INSERT スケジュール (テキスト, 背景色, 日付) " & _
+                              " VALUES(@text," & CInt(txtToday.BackColor.ToArgb) & ",'" & _
+                                   Strings.Left(gdatDate, 10) & "')"
+                    End If
+                    cmd.CommandText = msg
+                    ' The note text goes in as a parameter, so quotes and line breaks in it reach the
+                    ' table unchanged.
+                    cmd.Parameters.AddWithValue("@text", txtToday.Text)
+                    ' Fill runs the update or insert on the open connection; daSave gets no rows back.
+                    da.Fill(daSave)
+                    txtToday.Visible = False
+                    lblToday.Visible = True
+                    lblToday.Text = txtToday.Text
+                    pnlColor.Visible = False
+                Finally
+                    cn.Close()
+                    cmd.Dispose()
+                    cn.Dispose()
+                End Try
                 ' Both redraws run after the connection is disposed, so they do not share it.
                 subSetUpForm()
                 subDaySelect()

@@ -53,6 +53,8 @@ Public Class StatisticsTests
 
     <Fact>
     Public Sub WeeklyTableShowsTheWeekAndADaysEntriesAcrossAMonthEnd()
+        ' A day saved with no withdrawal or deposit.
+        Sql("INSERT INTO 残高 VALUES ('2026-12-15 00:00:00', 27000, NULL, NULL)")
         Dim stats = OpenStatistics()
         stats.btnMokuji1.PerformClick()
         Assert.Equal(2300, Cell(stats, 1, 0))
@@ -62,6 +64,7 @@ Public Class StatisticsTests
         Assert.Equal(247700, Cell(stats, 7, 14))
         Assert.Equal(27700, Cell(stats, 1, 15))
         Assert.Equal(-2300, Cell(stats, 1, 14))
+        Assert.Equal(-700, Cell(stats, 2, 14))
 
         stats.dgvMain.CurrentCell = stats.dgvMain.Item(1, 0)
         Raise(stats.dgvMain, "OnClick", EventArgs.Empty)
@@ -117,7 +120,8 @@ Public Class StatisticsTests
         Assert.Contains("□支出計　　　　････\6,300", lines)
         Assert.Contains("□収支　　　　　･･\243,700", lines)
 
-        stats.dtpS.Value = #12/6/2026#
+        ' A start date with a time of day still counts that day's spending.
+        stats.dtpS.Value = #12/14/2026 10:00:00 AM#
         stats.ComboBox1.Text = "PDF2"
         stats.btnPreview.PerformClick()
         Assert.Equal("PrintPreviewDialog", Said.Last())
