@@ -56,12 +56,6 @@ Partial Class Form1
     Friend WithEvents btn50 As System.Windows.Forms.Button
     Friend WithEvents btn49 As System.Windows.Forms.Button
     Friend WithEvents btn48 As System.Windows.Forms.Button
-    Friend WithEvents btnLoad As System.Windows.Forms.Button
-    Friend WithEvents btnSave As System.Windows.Forms.Button
-    Friend WithEvents btnMokuji6 As System.Windows.Forms.Button
-    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
-    Friend WithEvents btnPageSetUp As System.Windows.Forms.Button
-    Friend WithEvents btnPreview As System.Windows.Forms.Button
     Friend WithEvents btn47 As System.Windows.Forms.Button
     Friend WithEvents btn46 As System.Windows.Forms.Button
     Friend WithEvents btn45 As System.Windows.Forms.Button
@@ -113,44 +107,4 @@ Partial Class Form1
     Friend WithEvents btn3 As System.Windows.Forms.Button
     Friend WithEvents btn2 As System.Windows.Forms.Button
     Friend WithEvents btn1 As System.Windows.Forms.Button
-    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents btnItem As System.Windows.Forms.Button
-    Friend WithEvents pnlItem As System.Windows.Forms.Panel
-    Friend WithEvents btnCancel As System.Windows.Forms.Button
-    Friend WithEvents lblItem8 As System.Windows.Forms.Label
-    Friend WithEvents lblItem7 As System.Windows.Forms.Label
-    Friend WithEvents lblItem6 As System.Windows.Forms.Label
-    Friend WithEvents btnItemDelete As System.Windows.Forms.Button
-    Friend WithEvents btnItemClose As System.Windows.Forms.Button
-    Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents lblItem5 As System.Windows.Forms.Label
-    Friend WithEvents lblItem4 As System.Windows.Forms.Label
-    Friend WithEvents lblItem3 As System.Windows.Forms.Label
-    Friend WithEvents lblItem2 As System.Windows.Forms.Label
-    Friend WithEvents lblItem1 As System.Windows.Forms.Label
-    Friend WithEvents zg2 As ZedGraph.ZedGraphControl
-    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
-    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
-    Friend WithEvents PageSetupDialog1 As System.Windows.Forms.PageSetupDialog
-    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
-    Friend WithEvents btnGraph As System.Windows.Forms.Button
-
-    'Windows フォーム デザイナーで必要です。
-    Private components As System.ComponentModel.IContainer
-
-    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
-    <System.Diagnostics.DebuggerNonUserCode()> _
-    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        Try
-            If disposing AndAlso components IsNot Nothing Then
-                components.Dispose()
-            End If
-        Finally
-            MyBase.Dispose(disposing)
-        End Try
-    End Sub
-
-    Public Sub New()
-        InitializeComponent()
-    End Sub
 End Class

@@ -57,4 +57,31 @@ Partial Class Form1
     Friend WithEvents btn100 As System.Windows.Forms.Button
     Friend WithEvents btn99 As System.Windows.Forms.Button
     Friend WithEvents btn98 As System.Windows.Forms.Button
+    Friend WithEvents btnLoad As System.Windows.Forms.Button
+    Friend WithEvents btnSave As System.Windows.Forms.Button
+    Friend WithEvents btnMokuji6 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents btnPageSetUp As System.Windows.Forms.Button
+    Friend WithEvents btnPreview As System.Windows.Forms.Button
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents btnItem As System.Windows.Forms.Button
+    Friend WithEvents pnlItem As System.Windows.Forms.Panel
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents lblItem8 As System.Windows.Forms.Label
+    Friend WithEvents lblItem7 As System.Windows.Forms.Label
+    Friend WithEvents lblItem6 As System.Windows.Forms.Label
+    Friend WithEvents btnItemDelete As System.Windows.Forms.Button
+    Friend WithEvents btnItemClose As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lblItem5 As System.Windows.Forms.Label
+    Friend WithEvents lblItem4 As System.Windows.Forms.Label
+    Friend WithEvents lblItem3 As System.Windows.Forms.Label
+    Friend WithEvents lblItem2 As System.Windows.Forms.Label
+    Friend WithEvents lblItem1 As System.Windows.Forms.Label
+    Friend WithEvents zg2 As ZedGraph.ZedGraphControl
+    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PageSetupDialog1 As System.Windows.Forms.PageSetupDialog
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents btnGraph As System.Windows.Forms.Button
 End Class
