@@ -426,9 +426,7 @@ Partial Public Class Form1
                 Next item 'プリンタの数だけコンボボックスに項目の追加
 
                 Dim pdc As New PrintDocument
-                Dim str As String
-                str = pdc.PrinterSettings.PrinterName
-                ComboBox1.Text = str 'デフォルトプリンタをコンボボックスに表示
+                ComboBox1.Text = pdc.PrinterSettings.PrinterName 'デフォルトプリンタをコンボボックスに表示
 
                 '***  支出決済の表題　取得
                 strSql = "SELECT 支出コード, 支出名 FROM 支出名  ORDER BY 支出コード"

@@ -108,11 +108,11 @@ Partial Public Class Form3
                         ' The colour is stored as a signed ARGB integer, for example Color.White gives
                         ' -1.
                         msg = "UPDATE スケジュール SET テキスト = @text" & _
-                                ", 背景色 = " & CInt(txtToday.BackColor.ToArgb) & _
+                                ", 背景色 = " & txtToday.BackColor.ToArgb & _
                                 " WHERE 日付 ='" & Strings.Left(gdatDate, 10) & "'"
                     Else
                         msg = "INSERT スケジュール (テキスト, 背景色, 日付) " & _
-                              " VALUES(@text," & CInt(txtToday.BackColor.ToArgb) & ",'" & _
+                              " VALUES(@text," & txtToday.BackColor.ToArgb & ",'" & _
                                    Strings.Left(gdatDate, 10) & "')"
                     End If
                     cmd.CommandText = msg
@@ -312,7 +312,7 @@ lblError:
     ''' </summary>
     Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
         Dim cn As New System.Data.SqlServerCe.SqlCeConnection
-        Dim Month As Integer
+        Dim intNo As Integer
         Dim msg As String
         Dim cmd As System.Data.SqlServerCe.SqlCeCommand
         Dim daSave As New System.Data.DataTable
@@ -347,9 +347,9 @@ lblError:
         cmd.CommandText = msg
         daSave.Reset()
         da.Fill(daSave)
-        ' Month is used here as the 支出コード, so codes 1 to 12 get a budget of 0.
-        For Month = 1 To 12
-            msg = "UPDATE 予算 SET 予算 = 0 WHERE 支出コード=" & Month
+        ' 支出コード 1 to 12 get a budget of 0.
+        For intNo = 1 To 12
+            msg = "UPDATE 予算 SET 予算 = 0 WHERE 支出コード=" & intNo
             cmd.CommandText = msg
             daSave.Reset()
             da.Fill(daSave)
@@ -369,13 +369,13 @@ lblError:
         da.Fill(daSave)
         ' Chart rows 1 to 3 point to 支出コード 3 with the same detail number as the row; rows 4 to 8
         ' are cleared to NULL.
-        For Month = 1 To 8
-            If Month < 4 Then
+        For intNo = 1 To 8
+            If intNo < 4 Then
                 msg = "UPDATE 推移グラフ項目 SET 支出コード = 3 " & _
-                      " , 支出明細コード =" & Month & " WHERE no =" & Month
+                      " , 支出明細コード =" & intNo & " WHERE no =" & intNo
             Else
                 msg = "UPDATE 推移グラフ項目 SET 支出コード = NUll " & _
-                      " , 支出明細コード = NULL WHERE no =" & Month
+                      " , 支出明細コード = NULL WHERE no =" & intNo
             End If
             cmd.CommandText = msg
             daSave.Reset()
